@@ -226,12 +226,12 @@ Public Class Form1
         Application.Exit()
     End Sub
     Private Sub CleaningDefragOptimizeRebootWorker_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles CleaningDefragOptimizeRebootWorker.ProgressChanged
-        ' The bar moves 10 per report while it is at or below 90 and 15 once above it. From 0, the
-        ' six reports of this worker give 10, 20, 30, 40, 50, 60.
-        If Progress.Value > 90 Then
-            Progress.Value = Progress.Value + 15
+        ' The bar moves 15 per report while it is at or below 60 and 25 once above it. From 0, the
+        ' six reports of this worker give 15, 30, 45, 60, 75, 100.
+        If Progress.Value > 60 Then
+            Progress.Value = Progress.Value + 25
         Else
-            Progress.Value = Progress.Value + 10
+            Progress.Value = Progress.Value + 15
         End If
     End Sub
     Private Sub CleaningDefragOptimizeRebootWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles CleaningDefragOptimizeRebootWorker.RunWorkerCompleted
@@ -330,11 +330,11 @@ Public Class Form1
         Application.Exit()
     End Sub
     Private Sub CleaningDefragOptimizeShutdownWorker_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles CleaningDefragOptimizeShutdownWorker.ProgressChanged
-        ' Same stepping as the reboot variant: 10 per report up to 90, then 15.
-        If Progress.Value > 90 Then
-            Progress.Value = Progress.Value + 15
+        ' Same stepping as the reboot variant: 15 per report up to 60, then 25.
+        If Progress.Value > 60 Then
+            Progress.Value = Progress.Value + 25
         Else
-            Progress.Value = Progress.Value + 10
+            Progress.Value = Progress.Value + 15
         End If
     End Sub
     Private Sub CleaningDefragOptimizeShutdownWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles CleaningDefragOptimizeShutdownWorker.RunWorkerCompleted
