@@ -33,11 +33,11 @@ Public Class Form1Tests
     Public Sub WindowBuildsWithItsControlsPictureAndIcon()
         Dim form = Shown()
         Assert.Equal("FloorIt", form.Text)
-        Assert.NotNull(form.Icon)
+        Assert.NotSame(New Form().Icon, form.Icon)
         Assert.NotNull(form.PictureBox1.Image)
         Assert.Equal({"""Standard"" maintenance", """Reboot"" maintenance", """Shutdown"" maintenance"},
                      {form.StayOnMaintenance.Text, form.RebootMaintenance.Text, form.ShutdownMaintenance.Text})
-        Assert.Equal(2, form.ShutdownMaintenance.Controls.Count)
+        Assert.All({form.StayOnMaintenance, form.RebootMaintenance, form.ShutdownMaintenance}, Sub(g) Assert.Equal(2, g.Controls.Count))
         Assert.Equal("FloorIt is currently awaiting your selection...", form.ProgressInfo.Text)
         form.Close()
     End Sub
